@@ -41,4 +41,17 @@ Friend Module Dialogs
             End Sub)
         Return messages
     End Function
+
+    ' Clicks the button and types the answers into its input boxes in turn, pressing OK; Nothing presses Cancel.
+    Friend Sub ClickTyping(form As Form, buttonName As String, ParamArray answers As String())
+        Dim queue As New Queue(Of String)(answers)
+        ClickAnswering(form, buttonName,
+            Sub(box)
+                Dim answer = queue.Dequeue()
+                Dim controls = box.Controls.Cast(Of Control)()
+                If answer IsNot Nothing Then controls.OfType(Of TextBox)().Single().Text = answer
+                controls.OfType(Of Button)().Single(Function(b) b.Text = If(answer Is Nothing, "Cancel", "OK")).PerformClick()
+            End Sub)
+        Assert.Empty(queue)
+    End Sub
 End Module
