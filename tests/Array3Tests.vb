@@ -9,9 +9,11 @@ Public Class Array3Tests
     End Sub
 
     <Fact>
-    Public Sub EmptyAnswerFailsTheConversion()
+    Public Sub CancelledEmptyOrNonNumericAnswersCountAsZero()
         Using form = Shown(Of ARRAY3.Form1)()
-            Assert.Throws(Of InvalidCastException)(Sub() ClickTyping(form, "Button1", "3", ""))
+            ClickTyping(form, "Button1", "3", Nothing, "", "abc", "1", "1", "1", "1", "1", "1")
+            Assert.Equal("x  +y  =  c  " & vbCrLf & "3 +0 =3" & vbCrLf & "0 +0 =0" & vbCrLf & "1 +1 =2" & vbCrLf &
+                         "1 +1 =2" & vbCrLf & "1 +1 =2" & vbCrLf, form.Controls("TextBox1").Text)
         End Using
     End Sub
 End Class

@@ -8,9 +8,9 @@ Public Class Form1
         TextBox1.Text = TextBox1.Text & "x  +y  =  c  " & vbCrLf
         ' Runs five times, with a going from 0 to 4.
         While a <= 4
-            ' Cancel, empty or non-numeric input fails the conversion to Integer and throws.
-            x(a) = InputBox("أدخل قيمة  x")
-            y(a) = InputBox("أدخل قيمة  y")
+            ' Val reads Cancel, empty or non-numeric input as 0.
+            x(a) = Val(InputBox("أدخل قيمة  x"))
+            y(a) = Val(InputBox("أدخل قيمة  y"))
             c(a) = x(a) + y(a)
             TextBox1.Text = TextBox1.Text & x(a) & " +" & y(a) & " =" & c(a) & vbCrLf
             a = a + 1
